@@ -1,0 +1,2 @@
+Public Class Über
+End Class
