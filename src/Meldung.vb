@@ -1,5 +1,6 @@
 Public Class Meldung
     Private Sub Meldung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim Tresorknacker As Tresorknacker = Owner '^-- Das Spiel, das die Meldung geöffnet hat.
         ' Runs only once, when the form loads, so Spiel_Gewonnen and Code must be set before it is
         ' shown; later changes never update this window.
         If Tresorknacker.Spiel_Gewonnen = False Then '=== Auswertung: Verloren, falls Spiel_Gewonnen auf falsch gestellt wurde =================================================================
