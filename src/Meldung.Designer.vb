@@ -31,7 +31,7 @@ Partial Class Meldung
         'Bildanzeige
         '
         Me.Bildanzeige.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Bildanzeige.Image = Global.Tresorknacker.My.Resources.Resources._20707600
+        Me.Bildanzeige.Image = Global.Tresorknacker.My.Resources.Resources.Bild_Verloren
         Me.Bildanzeige.InitialImage = Nothing
         Me.Bildanzeige.Location = New System.Drawing.Point(0, 0)
         Me.Bildanzeige.Name = "Bildanzeige"

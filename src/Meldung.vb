@@ -4,11 +4,11 @@ Public Class Meldung
         ' Runs only once, when the form loads, so Spiel_Gewonnen and Code must be set before it is
         ' shown; later changes never update this window.
         If Tresorknacker.Spiel_Gewonnen = False Then '=== Auswertung: Verloren, falls Spiel_Gewonnen auf falsch gestellt wurde =================================================================
-            Me.Bildanzeige.Image = My.Resources._20707600 '^-- Verliert (falls der Code falsch war). [Bild: Polizei]
+            Me.Bildanzeige.Image = My.Resources.Bild_Verloren '^-- Verliert (falls der Code falsch war). [Bild: Polizei]
             ' Only the loss message reveals the code.
             Me.lblAnzeige.Text = "Verloren. Die Polizei hat das Haus umstellt. Der Code war " & Tresorknacker.Code & " ." '^ --- Meldungsausgabe ---
         ElseIf Tresorknacker.Spiel_Gewonnen Then '------------ Abfrage: Ist die Bedingung für Sieg erfüllt? ---
-            Me.Bildanzeige.Image = My.Resources._25208290 '^-- Gewinnt.
+            Me.Bildanzeige.Image = My.Resources.Bild_Gewonnen '^-- Gewinnt.
             Me.lblAnzeige.Text = "Gewonnen. Du kannst unbeobachtet mit dem Zaster verschwinden." '^ --- Meldungsausgabe ---
         End If '-Ende der Abfrage: "Sieg/Niederlage ?".
     End Sub '=== Ab hier wird die Form nur noch angezeigt. ========================================================================================================= <-[Prozeduranzeige]

@@ -15,15 +15,15 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property _20707600() As System.Drawing.Bitmap
+        Friend ReadOnly Property Bild_Verloren() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_20707600"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Bild_Verloren"), System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _25208290() As System.Drawing.Bitmap
+        Friend ReadOnly Property Bild_Gewonnen() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_25208290"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Bild_Gewonnen"), System.Drawing.Bitmap)
             End Get
         End Property
 
