@@ -14,7 +14,7 @@ Public Class Tresorknacker
         Next
 
         For Each child As Label In Me.Controls.OfType(Of Label)
-            If child.Name IsNot "lblAnzeige" AndAlso child.Name IsNot "lblHinweis" Then
+            If child.Name <> "lblAnzeige" AndAlso child.Name <> "lblHinweis" Then
                 child.Enabled = False
             End If
         Next
@@ -25,15 +25,9 @@ Public Class Tresorknacker
     ''' matches the mask text.
     ''' </summary>
     Private Function Code_generieren() As String
-
-
-        Dim Code As String
         Dim rand As New Random
 
-        Code = rand.Next(0, 10) & "-" & rand.Next(0, 10) & "-" & rand.Next(0, 10) & "-" & rand.Next(0, 10)
-
-        Code_generieren = Code
-
+        Return rand.Next(0, 10) & "-" & rand.Next(0, 10) & "-" & rand.Next(0, 10) & "-" & rand.Next(0, 10)
     End Function
 
     ''' <summary>
@@ -51,9 +45,8 @@ Public Class Tresorknacker
         Dim i As Integer = 0
 
         For i = 0 To 3 Step 1
-            Dim n As String = Zahlen_Eingabe(i)
             Dim n_It As Integer = 0
-            If Int32.TryParse(n, n_It) Then
+            If Int32.TryParse(Zahlen_Eingabe(i), n_It) Then
 
             Else
 
@@ -146,7 +139,7 @@ Public Class Tresorknacker
             If Ergebnis Is Nothing Then
                 aktuelles_Label.Text = "XXXX"
 
-            ElseIf Ergebnis <> "" AndAlso Ergebnis IsNot "fertig" Then
+            ElseIf Ergebnis <> "" AndAlso Ergebnis <> "fertig" Then
                 ' A wrong guess locks its box, so it cannot be sent again, and only then opens the
                 ' next attempt.
                 MaskTextBox.Enabled = False
@@ -249,7 +242,7 @@ Public Class Tresorknacker
 
         'Alle Code-Labels zurückgesetzt und deaktiviert werden
         For Each child As Label In Me.Controls.OfType(Of Label)
-            If child.Name IsNot "lblAnzeige" AndAlso child.Name IsNot "lblHinweis" Then
+            If child.Name <> "lblAnzeige" AndAlso child.Name <> "lblHinweis" Then
                 child.Text = "XXXX"
                 child.Enabled = False
             End If
